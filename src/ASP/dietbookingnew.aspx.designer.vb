@@ -1,0 +1,525 @@
+Imports System.Web.UI
+Imports System.Web.UI.HtmlControls
+Imports System.Web.UI.WebControls
+
+Namespace ASP
+Partial Public Class dietary_dietbookingnew_aspx
+    Inherits Global.Dietary_DietBookingNew
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control69(__ctrl As Control)
+        Dim hidden1, hidden10, hidden11, hidden12 As HtmlInputHidden
+        Dim literalControl As DataBoundLiteralControl
+        Dim imageButton As ImageButton
+        Dim cell1, cell2, cell3 As HtmlTableCell
+        Dim hidden2, hidden3, hidden4, hidden5, hidden6, hidden7, hidden8, hidden9 As HtmlInputHidden
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td class=''>" & vbCrLf & "                                            "))
+        hidden1 = __BuildControl__control70()
+        parser.AddParsedSubObject(hidden1)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden2 = __BuildControl__control71()
+        parser.AddParsedSubObject(hidden2)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden3 = __BuildControl__control72()
+        parser.AddParsedSubObject(hidden3)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden4 = __BuildControl__control73()
+        parser.AddParsedSubObject(hidden4)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden5 = __BuildControl__control74()
+        parser.AddParsedSubObject(hidden5)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden6 = __BuildControl__control75()
+        parser.AddParsedSubObject(hidden6)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden7 = __BuildControl__control76()
+        parser.AddParsedSubObject(hidden7)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden8 = __BuildControl__control77()
+        parser.AddParsedSubObject(hidden8)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden9 = __BuildControl__control78()
+        parser.AddParsedSubObject(hidden9)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden10 = __BuildControl__control79()
+        parser.AddParsedSubObject(hidden10)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden11 = __BuildControl__control80()
+        parser.AddParsedSubObject(hidden11)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        hidden12 = __BuildControl__control81()
+        parser.AddParsedSubObject(hidden12)
+        literalControl = __BuildControl__control82()
+        parser.AddParsedSubObject(literalControl)
+        imageButton = __BuildControl__control83()
+        parser.AddParsedSubObject(imageButton)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        "))
+        cell1 = __BuildControl__control84()
+        parser.AddParsedSubObject(cell1)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
+        cell2 = __BuildControl__control86()
+        parser.AddParsedSubObject(cell2)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
+        cell3 = __BuildControl__control87()
+        parser.AddParsedSubObject(cell3)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </tr>" & vbCrLf & "                                "))
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control90() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFootItemSlno"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control91() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFooterSerialNo"
+        ctl.Value = "NIL"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control92() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFooterItemCancel"
+        ctl.Value = "I"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control93() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFooterDietOrder"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control94() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFooterAddToday"
+        ctl.Value = "N"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control95() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFooterBilled"
+        ctl.Value = "N"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control96() As HtmlSelect
+        Dim result As HtmlSelect
+        Dim ctl As New HtmlSelect()
+        ctl.TemplateControl = Me
+        ctl.ID = "OptDiet_PersonType"
+        CType(ctl, IAttributeAccessor).SetAttribute("class", "input_allocate bedshift_popup_txt2 Mandatory jumpFocusToNext clsNPOStatus")
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control97() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hdnFooterPersonType"
+        AddHandler ctl.DataBinding, AddressOf __DataBinding__control97
+        result = ctl
+        Return result
+    End Function
+
+    Public Sub __DataBinding__control97(sender As Object, e As EventArgs)
+        Dim container As RepeaterItem
+        Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
+        container = CType(target.BindingContainer, RepeaterItem)
+        target.Value = Convert.ToString(IIf(chk_Npo.Checked AndAlso Sel_DietSetting.Value = "CD" AndAlso hdnBystanderDietNPO.Value <> "", "B", "P"), Globalization.CultureInfo.CurrentCulture)
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control100() As ListItem
+        Dim result As ListItem
+        Dim item As New ListItem()
+        item.Value = "0"
+        item.Text = "--Select supply time--"
+        result = item
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control99(__ctrl As ListItemCollection)
+        Dim item As ListItem = __BuildControl__control100()
+        __ctrl.Add(item)
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control98() As DropDownList
+        Dim result As DropDownList
+        Dim ctl As New DropDownList()
+        ctl.TemplateControl = Me
+        ctl.ApplyStyleSheetSkin(Me)
+        ctl.ID = "ddlDietSupplyTime"
+        CType(ctl, IAttributeAccessor).SetAttribute("class", "chooseCombo")
+        CType(ctl, IAttributeAccessor).SetAttribute("Style", "width: 90%; display: none;")
+        __BuildControl__control99(ctl.Items)
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control101() As HtmlInputText
+        Dim result As HtmlInputText
+        Dim ctl As New HtmlInputText()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
+        ctl.ID = "Txt_SupplyTime"
+        CType(ctl, IAttributeAccessor).SetAttribute("autocomplete", "off")
+        CType(ctl, IAttributeAccessor).SetAttribute("class", "Mandatory clsDictList jumpFocusToNext clsNPOStatus")
+        CType(ctl, IAttributeAccessor).SetAttribute("style", "width: 91%;")
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control102() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidFooterSupplyCode"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control103() As HtmlInputText
+        Dim result As HtmlInputText
+        Dim ctl As New HtmlInputText()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
+        ctl.ID = "txt_DietType"
+        CType(ctl, IAttributeAccessor).SetAttribute("autocomplete", "off")
+        CType(ctl, IAttributeAccessor).SetAttribute("class", "Mandatory clsDictList jumpFocusToNext clsNPOStatus")
+        CType(ctl, IAttributeAccessor).SetAttribute("style", "width: 92%;")
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control104() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hdnFooterDietCode"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control105() As HtmlInputText
+        Dim result As HtmlInputText
+        Dim ctl As New HtmlInputText()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
+        ctl.ID = "txtItem_qty"
+        ctl.MaxLength = 2
+        CType(ctl, IAttributeAccessor).SetAttribute("class", "DataEntryBox jumpFocusToNext clsNPOStatus NumberBox")
+        CType(ctl, IAttributeAccessor).SetAttribute("style", "width: 100%; text-align: center; box-sizing: border-box")
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control107() As ImageButton
+        Dim result As ImageButton
+        Dim ctl As New ImageButton()
+        ctl.ApplyStyleSheetSkin(Me)
+        ctl.ImageUrl = "../Img/today.png"
+        CType(ctl, IAttributeAccessor).SetAttribute("Style", "padding: 2px; margin-top: 1px;")
+        ctl.CssClass = "NewButton clsNPOStatus clsaddButton"
+        ctl.ID = "btnAddDiet"
+        ctl.ToolTip = "Required Today"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control106() As HtmlTableCell
+        Dim result As HtmlTableCell
+        Dim cell As New HtmlTableCell("td")
+        cell.TemplateControl = Me
+        CType(cell, IAttributeAccessor).SetAttribute("class", "")
+        CType(cell, IAttributeAccessor).SetAttribute("style", "width: 23px")
+        cell.ID = "tdAddDiet"
+        Dim addButton As ImageButton
+        Dim parser As IParserAccessor = cell
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        addButton = __BuildControl__control107()
+        parser.AddParsedSubObject(addButton)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
+        result = cell
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control108() As ImageButton
+        Dim result As ImageButton
+        Dim ctl As New ImageButton()
+        ctl.TemplateControl = Me
+        ctl.ApplyStyleSheetSkin(Me)
+        ctl.ImageUrl = "../Img/OK.png"
+        CType(ctl, IAttributeAccessor).SetAttribute("Style", "padding: 2px; margin-top: 1px;")
+        ctl.CommandName = "AddRow"
+        ctl.CssClass = "NewButton clsNPOStatus clsaddButton"
+        ctl.ID = "DietListingImagebtnAdd"
+        ctl.ToolTip = "Add Item"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control109() As ImageButton
+        Dim result As ImageButton
+        Dim ctl As New ImageButton()
+        ctl.TemplateControl = Me
+        ctl.ApplyStyleSheetSkin(Me)
+        ctl.ImageUrl = "../Img/Clear.png"
+        CType(ctl, IAttributeAccessor).SetAttribute("Style", "padding: 2px; margin-top: 1px;")
+        ctl.CommandName = "ClearTxt"
+        ctl.CssClass = "NewButton clsNPOStatus clsaddButton"
+        ctl.ID = "DietListingImagebtnClear"
+        ctl.ToolTip = "Clear"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control89(__ctrl As Control)
+        Dim footerItemSlno As HtmlInputHidden
+        Dim footerSupplyTime As HtmlInputText
+        Dim footerSupplyCode As HtmlInputHidden
+        Dim footerDietType As HtmlInputText
+        Dim footerDietCode As HtmlInputHidden
+        Dim footerItemQty As HtmlInputText
+        Dim footerAddDietCell As HtmlTableCell
+        Dim footerAddButton, footerClearButton As ImageButton
+        Dim footerSerialNo, footerItemCancel, footerDietOrder, footerAddToday, footerBilled As HtmlInputHidden
+        Dim footerPersonTypeSelect As HtmlSelect
+        Dim footerPersonType As HtmlInputHidden
+        Dim footerSupplyTimeList As DropDownList
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    <tr style=""display: none;"">" & vbCrLf & "                                        <td>" & vbCrLf & "                                            "))
+        footerItemSlno = __BuildControl__control90()
+        parser.AddParsedSubObject(footerItemSlno)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerSerialNo = __BuildControl__control91()
+        parser.AddParsedSubObject(footerSerialNo)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerItemCancel = __BuildControl__control92()
+        parser.AddParsedSubObject(footerItemCancel)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerDietOrder = __BuildControl__control93()
+        parser.AddParsedSubObject(footerDietOrder)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerAddToday = __BuildControl__control94()
+        parser.AddParsedSubObject(footerAddToday)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerBilled = __BuildControl__control95()
+        parser.AddParsedSubObject(footerBilled)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            "))
+        footerPersonTypeSelect = __BuildControl__control96()
+        parser.AddParsedSubObject(footerPersonTypeSelect)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerPersonType = __BuildControl__control97()
+        parser.AddParsedSubObject(footerPersonType)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            "))
+        footerSupplyTimeList = __BuildControl__control98()
+        parser.AddParsedSubObject(footerSupplyTimeList)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerSupplyTime = __BuildControl__control101()
+        parser.AddParsedSubObject(footerSupplyTime)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerSupplyCode = __BuildControl__control102()
+        parser.AddParsedSubObject(footerSupplyCode)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            "))
+        footerDietType = __BuildControl__control103()
+        parser.AddParsedSubObject(footerDietType)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
+        footerDietCode = __BuildControl__control104()
+        parser.AddParsedSubObject(footerDietCode)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 5%"">" & vbCrLf & "                                            "))
+        footerItemQty = __BuildControl__control105()
+        parser.AddParsedSubObject(footerItemQty)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        "))
+        footerAddDietCell = __BuildControl__control106()
+        parser.AddParsedSubObject(footerAddDietCell)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <td class='' style=""width: 10px"">" & vbCrLf & "                                            "))
+        footerAddButton = __BuildControl__control108()
+        parser.AddParsedSubObject(footerAddButton)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td class='' style=""width: 10px"">" & vbCrLf & "                                            "))
+        footerClearButton = __BuildControl__control109()
+        parser.AddParsedSubObject(footerClearButton)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                "))
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRptrDietEntryTable() As Repeater
+        Dim result As Repeater
+        Dim ctl As New Repeater()
+        RptrDietEntryTable = ctl
+        ctl.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control67))
+        ctl.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control69))
+        ctl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control89))
+        ctl.ID = "RptrDietEntryTable"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControldiv_DietEntryList() As HtmlGenericControl
+        Dim result As HtmlGenericControl
+        Dim ctl As New HtmlGenericControl("div")
+        div_DietEntryList = ctl
+        ctl.TemplateControl = Me
+        ctl.ID = "div_DietEntryList"
+        CType(ctl, IAttributeAccessor).SetAttribute("style", "display: block; overflow-y: auto; padding: 2px; min-height: 100px;")
+        Dim entryRepeater As Repeater
+        Dim parser As IParserAccessor = ctl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+        entryRepeater = __BuildControlRptrDietEntryTable()
+        parser.AddParsedSubObject(entryRepeater)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control111() As HtmlImage
+        Dim result As HtmlImage
+        Dim ctl As New HtmlImage()
+        ctl.TemplateControl = Me
+        ctl.ID = "imgAdditem"
+        ctl.Src = "../Img/add.png"
+        ctl.Alt = ""
+        CType(ctl, IAttributeAccessor).SetAttribute("title", "Popup Cart")
+        CType(ctl, IAttributeAccessor).SetAttribute("class", "NewButton clsaddButton")
+        CType(ctl, IAttributeAccessor).SetAttribute("style", "padding: 0px; cursor: pointer; width: 24px; height: 24px;")
+        CType(ctl, IAttributeAccessor).SetAttribute("onclick", "PopupAddDiet('Extra');")
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control110(__ctrl As Control)
+        Dim addItemImage As HtmlImage = __BuildControl__control111()
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(addItemImage)
+        __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf __Render__control110))
+    End Sub
+
+    Private Sub __Render__control110(__w As HtmlTextWriter, parameterContainer As Control)
+        Me.WriteUTF8ResourceString(__w, 111657, 1371, True)
+        If hdnchargeable.Value = "0" Then
+            __w.Write(vbCrLf & "                                            <th id=""thchargeable"" rowspan='1' colspan='1' style=""width: 4%; text-align: center;"">Chargeable" & vbCrLf & "                                            </th>" & vbCrLf & "                                            ")
+        End If
+        Me.WriteUTF8ResourceString(__w, 113028, 387, True)
+        parameterContainer.Controls(0).RenderControl(__w)
+        __w.Write(vbCrLf & "                                            </th>" & vbCrLf & "                                            <th align='left' rowspan='1' colspan='1' style=""width: 10px;""></th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                ")
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control113() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidExtraItemSlno"
+        AddHandler ctl.DataBinding, AddressOf __DataBinding__control113
+        result = ctl
+        Return result
+    End Function
+
+    Public Sub __DataBinding__control113(sender As Object, e As EventArgs)
+        Dim container As RepeaterItem
+        Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
+        container = CType(target.BindingContainer, RepeaterItem)
+        Dim dataItem As Object = container.DataItem
+        target.Value = Convert.ToString(dataItem("ItemSlno"), Globalization.CultureInfo.CurrentCulture)
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control114() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidExtraDbSerialNo"
+        AddHandler ctl.DataBinding, AddressOf __DataBinding__control114
+        result = ctl
+        Return result
+    End Function
+
+    Public Sub __DataBinding__control114(sender As Object, e As EventArgs)
+        Dim container As RepeaterItem
+        Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
+        container = CType(target.BindingContainer, RepeaterItem)
+        Dim dataItem As Object = container.DataItem
+        target.Value = Convert.ToString(dataItem("DbSerialNo"), Globalization.CultureInfo.CurrentCulture)
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control115() As HtmlInputHidden
+        Dim result As HtmlInputHidden
+        Dim ctl As New HtmlInputHidden()
+        ctl.TemplateControl = Me
+        CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidExtraPersonType"
+        AddHandler ctl.DataBinding, AddressOf __DataBinding__control115
+        result = ctl
+        Return result
+    End Function
+
+    Public Sub __DataBinding__control115(sender As Object, e As EventArgs)
+        Dim container As RepeaterItem
+        Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
+        container = CType(target.BindingContainer, RepeaterItem)
+        Dim dataItem As Object = container.DataItem
+        target.Value = Convert.ToString(dataItem("PersonType"), Globalization.CultureInfo.CurrentCulture)
+    End Sub
+
+End Class
+End Namespace
