@@ -6,6 +6,17 @@ Partial Public Class dietary_dietbookingnew_aspx
 
     Private Shared __fileDependencies As Object
 
+    Private Shared __initialized As Boolean
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Public Sub New()
+        MyBase.New()
+        If (__initialized = False) Then
+            __stringResource = Me.ReadStringResource()
+            __initialized = True
+        End If
+    End Sub
+
     '''<summary>
     '''FrameworkInitialize method.
     '''</summary>

@@ -30,6 +30,491 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnMaximized() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnMaximized = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnMaximized"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnstopped() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnstopped = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnstopped"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnBystanderDietNPO() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnBystanderDietNPO = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnBystanderDietNPO"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnPatNo() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnPatNo = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnPatNo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnInpatNo() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnInpatNo = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnInpatNo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnPageState() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnPageState = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnPageState"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlAccordionState() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.AccordionState = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "AccordionState"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnipno() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnipno = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnipno"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnptno() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnptno = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnptno"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdntxtfrom() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdntxtfrom = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdntxtfrom"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdntxtto() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdntxtto = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdntxtto"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnloadfrom() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnloadfrom = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnloadfrom"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnslnoitem() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnslnoitem = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnslnoitem"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnEditSlNo() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnEditSlNo = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnEditSlNo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnslnoextraitem() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnslnoextraitem = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnslnoextraitem"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnchargeable() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnchargeable = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnchargeable"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdncheck() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdncheck = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdncheck"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdndietgroup() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdndietgroup = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdndietgroup"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdneditmode() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdneditmode = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdneditmode"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnAllExtraFood() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnAllExtraFood = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnAllExtraFood"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnModifyChargeable() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnModifyChargeable = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnModifyChargeable"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhdnCancelActionFor() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnCancelActionFor = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hdnCancelActionFor"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhiddietslno() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hiddietslno = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hiddietslno"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhiddietchange() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hiddietchange = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hiddietchange"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlhiddbddate() As HtmlInputHidden
+            Dim ctl As HtmlInputHidden = New HtmlInputHidden()
+            Me.hiddbddate = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctl.ID = "hiddbddate"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_pId() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_pId = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_pId"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_PatientName() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_PatientName = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_PatientName"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_DocName() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_DocName = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_DocName"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_IpNo() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_IpNo = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_IpNo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_AdmitDate() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_AdmitDate = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_AdmitDate"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldiv_AdmitReason() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.div_AdmitReason = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "div_AdmitReason"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_NursingStation() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_NursingStation = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_NursingStation"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlDiv_Room() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Div_Room = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "Div_Room"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLbl_BedNo() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divLbl_BedNo = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divLbl_BedNo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlDivRightCloseButton() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.DivRightCloseButton = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "DivRightCloseButton"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlheaderGroup() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.headerGroup = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "headerGroup"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlulBascket() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("ul")
+            Me.ulBascket = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "ulBascket"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlimgMinQty() As HtmlImage
+            Dim ctl As HtmlImage = New HtmlImage()
+            Me.imgMinQty = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "imgMinQty"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlimgPlusQty() As HtmlImage
+            Dim ctl As HtmlImage = New HtmlImage()
+            Me.imgPlusQty = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "imgPlusQty"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRptrDietHistoryList() As Repeater
+            Dim ctl As Repeater = New Repeater()
+            Me.RptrDietHistoryList = ctl
+            ctl.ID = "RptrDietHistoryList"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRepeater1() As Repeater
+            Dim ctl As Repeater = New Repeater()
+            Me.Repeater1 = ctl
+            ctl.ID = "Repeater1"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControltxtIpNo() As HtmlInputText
+            Dim ctl As HtmlInputText = New HtmlInputText()
+            Me.txtIpNo = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
+            ctl.ID = "txtIpNo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlbtnSearch() As Button
+            Dim ctl As Button = New Button()
+            Me.btnSearch = ctl
+            ctl.TemplateControl = Me
+            ctl.ApplyStyleSheetSkin(Me)
+            ctl.ID = "btnSearch"
+            ctl.Text = "Search"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivSearch() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divSearch = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "divSearch"
+            Dim parser As IParserAccessor = ctl
+            parser.AddParsedSubObject(Me.__BuildControltxtIpNo())
+            parser.AddParsedSubObject(Me.__BuildControlbtnSearch())
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlchk_Npo() As HtmlInputCheckBox
+            Dim ctl As HtmlInputCheckBox = New HtmlInputCheckBox()
+            Me.chk_Npo = ctl
+            ctl.TemplateControl = Me
+            CType(ctl, IAttributeAccessor).SetAttribute("type", "checkbox")
+            ctl.ID = "chk_Npo"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlSel_DietSetting() As HtmlSelect
+            Dim ctl As HtmlSelect = New HtmlSelect()
+            Me.Sel_DietSetting = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "Sel_DietSetting"
+            ctl.Items.Add(New ListItem(""))
+            ctl.Items.Add(New ListItem("CD"))
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldiv_EntryBlock() As HtmlGenericControl
+            Dim ctl As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.div_EntryBlock = ctl
+            ctl.TemplateControl = Me
+            ctl.ID = "div_EntryBlock"
+            Dim parser As IParserAccessor = ctl
+            parser.AddParsedSubObject(Me.__BuildControlchk_Npo())
+            parser.AddParsedSubObject(Me.__BuildControlSel_DietSetting())
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControl__control3(ByVal __ctrl As Control)
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControldivLoadMessage() As UpdateProgress
+            Dim ctl As UpdateProgress = New UpdateProgress()
+            Me.divLoadMessage = ctl
+            ctl.ProgressTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control3))
+            ctl.ID = "divLoadMessage"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlScriptManager1() As ScriptManager
+            Dim ctl As ScriptManager = New ScriptManager()
+            Me.ScriptManager1 = ctl
+            ctl.ID = "ScriptManager1"
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control2() As HtmlHead
+            Dim ctl As HtmlHead = New HtmlHead("head")
+            Return ctl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControllblEdituser() As HtmlGenericControl
             Dim ctl As HtmlGenericControl = New HtmlGenericControl("label")
             Me.lblEdituser = ctl

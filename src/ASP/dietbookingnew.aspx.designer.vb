@@ -462,6 +462,52 @@ Partial Public Class dietary_dietbookingnew_aspx
     End Sub
 
     <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control112(__ctrl As Control)
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            "))
+        parser.AddParsedSubObject(__BuildControl__control113())
+        parser.AddParsedSubObject(__BuildControl__control114())
+        parser.AddParsedSubObject(__BuildControl__control115())
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                "))
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control116(__ctrl As Control)
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </table>" & vbCrLf & "                                "))
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRptrExtraItemTable() As Repeater
+        Dim result As Repeater
+        Dim ctl As New Repeater()
+        RptrExtraItemTable = ctl
+        ctl.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control110))
+        ctl.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control112))
+        ctl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control116))
+        ctl.ID = "RptrExtraItemTable"
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControldiv_extraItemTable() As HtmlGenericControl
+        Dim result As HtmlGenericControl
+        Dim ctl As New HtmlGenericControl("div")
+        div_extraItemTable = ctl
+        ctl.TemplateControl = Me
+        ctl.ID = "div_extraItemTable"
+        Dim extraRepeater As Repeater
+        Dim parser As IParserAccessor = ctl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+        extraRepeater = __BuildControlRptrExtraItemTable()
+        parser.AddParsedSubObject(extraRepeater)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
+        result = ctl
+        Return result
+    End Function
+
+    <DebuggerNonUserCode()>
     Private Function __BuildControl__control113() As HtmlInputHidden
         Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()

@@ -40,6 +40,19 @@ Partial Class dietary_dietbookingnew_aspx
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRptDietGroup() As System.Web.UI.WebControls.Repeater
+
+        Dim __ctrl As System.Web.UI.WebControls.Repeater
+
+        __ctrl = New System.Web.UI.WebControls.Repeater
+        Me.RptDietGroup = __ctrl
+        __ctrl.ID = "RptDietGroup"
+
+        Return __ctrl
+
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control68() As System.Web.UI.HtmlControls.HtmlImage
 
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlImage

@@ -1,0 +1,4 @@
+Partial Class Dietary_DietBookingNew
+    Inherits System.Web.UI.Page
+
+End Class
