@@ -66,7 +66,9 @@ Partial Class Dietary_DietBookingNew
         Return list
     End Function
 
-    Protected Sub Page_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    ' Not named Page_Load: the compiled page keeps AutoEventWireup on, which would call a Page_Load
+    ' once more beside its Handles clause.
+    Protected Sub Dietary_DietBookingNew_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         If Not IsPostBack Then
             BindDiets(NumberedList(New DataRow() {}, DietColumns))
             RptrExtraItemTable.DataSource = NumberedList(New DataRow() {}, ExtraColumns)
