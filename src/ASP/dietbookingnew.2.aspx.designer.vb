@@ -489,6 +489,7 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControl__control3(ByVal __ctrl As Control)
+            ' divLoadMessage's progress template: the first commit holds none of its content.
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
