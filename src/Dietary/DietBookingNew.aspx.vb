@@ -50,11 +50,16 @@ Partial Class Dietary_DietBookingNew
         RptrDietEntryTable.DataBind()
     End Sub
 
+    ' Lists the given booked diets and extra items.
+    Private Sub BindLists(ByVal diets As IEnumerable(Of DataRow), ByVal extras As IEnumerable(Of DataRow))
+        BindDiets(NumberedList(diets, DietColumns))
+        RptrExtraItemTable.DataSource = NumberedList(extras, ExtraColumns)
+        RptrExtraItemTable.DataBind()
+    End Sub
+
     ' Lists the booked diets and the extra items of an IP number from the store.
     Private Sub LoadDiets(ByVal store As DataSet, ByVal ipNo As String)
-        BindDiets(NumberedList(PatientRows(store, "DietBooking", ipNo), DietColumns))
-        RptrExtraItemTable.DataSource = NumberedList(PatientRows(store, "ExtraItem", ipNo), ExtraColumns)
-        RptrExtraItemTable.DataBind()
+        BindLists(PatientRows(store, "DietBooking", ipNo), PatientRows(store, "ExtraItem", ipNo))
     End Sub
 
     ' The booked diet rows on the page, read back from each item's hidden fields.
@@ -70,9 +75,7 @@ Partial Class Dietary_DietBookingNew
     ' once more beside its Handles clause.
     Protected Sub Dietary_DietBookingNew_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         If Not IsPostBack Then
-            BindDiets(NumberedList(New DataRow() {}, DietColumns))
-            RptrExtraItemTable.DataSource = NumberedList(New DataRow() {}, ExtraColumns)
-            RptrExtraItemTable.DataBind()
+            BindLists(New DataRow() {}, New DataRow() {})
         End If
     End Sub
 
