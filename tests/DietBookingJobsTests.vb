@@ -12,6 +12,10 @@ Public Class DietBookingJobsTests
         store.Tables("DietBooking").Rows.Add("IP200", "15", "P", "Normal Diet", "D4", "08:00", "S1", "I", "1", "N", "N", "1")
         store.Tables("DietBooking").Rows.Add("IP100", "13", "P", "Fruit Diet", "D3", "19:00", "S3", "I", "3", "N", "N", "1")
         store.Tables("ExtraItem").Rows.Add("IP100", "21", "P")
+        For i = 1 To 8
+            store.Tables("Patient").Rows.Add("IP30" & i, "P30" & i, "Patient " & i, "Dr. Rao", "2026-12-05", "Fever", "NS-3", "30" & i, "B" & i)
+            store.Tables("DietBooking").Rows.Add("IP30" & i, CStr(i), "P", "Soft Diet", "D1", "08:00", "S1", "I", "1", "N", "N", "1")
+        Next
         store.WriteXml(path, Data.XmlWriteMode.WriteSchema)
     End Sub
 
@@ -125,6 +129,17 @@ Public Class DietBookingJobsTests
         Assert.Equal({"15", "16"}, again.Values("hdndietLSerialNo"))
         Assert.Equal({"Normal Diet", "Soft Diet"}, again.Values("hdndietLDietType"))
         Assert.Equal({"11", "12", "13"}, Search("IP100").Values("hdndietLSerialNo"))
+    End Sub
+
+    <Fact>
+    Public Sub SavesAtTheSameTimeAllKeepTheirChanges()
+        Dim ipNos = Enumerable.Range(1, 8).Select(Function(i) "IP30" & i).ToArray()
+        Dim emptied = ipNos.Select(Function(ipNo) Search(ipNo).Post("ctl01$ImageButton1")).ToArray()
+        ServicePointManager.DefaultConnectionLimit = emptied.Length
+
+        Threading.Tasks.Parallel.ForEach(emptied, Sub(page) page.Post("__EVENTTARGET=btSave"))
+
+        Assert.All(ipNos, Sub(ipNo) Assert.Empty(Search(ipNo).Values("hdndietLItemId")))
     End Sub
 
 End Class

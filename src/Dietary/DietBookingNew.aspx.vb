@@ -19,9 +19,14 @@ Partial Class Dietary_DietBookingNew
         Return Server.MapPath(ConfigurationManager.AppSettings("DietBookingStore"))
     End Function
 
+    ' Requests run at the same time: one at a time reads the store file or saves it.
+    Private Shared ReadOnly StoreLock As New Object()
+
     Private Function ReadStore() As DataSet
         Dim store As New DataSet()
-        store.ReadXml(StorePath())
+        SyncLock StoreLock
+            store.ReadXml(StorePath())
+        End SyncLock
         Return store
     End Function
 
@@ -130,27 +135,29 @@ Partial Class Dietary_DietBookingNew
     End Sub
 
     Protected Sub btSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btSave.Click
-        Dim store = ReadStore()
-        Dim bookings = store.Tables("DietBooking")
-        Dim serial = bookings.Rows.Cast(Of DataRow)().Select(Function(row) CInt(Val(Convert.ToString(row("DbSerialNo"))))).DefaultIfEmpty().Max()
-        For Each row In PatientRows(store, "DietBooking", hidipnumber.Value)
-            row.Delete()
-        Next
-        For Each posted As DataRow In PostedDiets().Rows
-            Dim row = bookings.NewRow()
-            row("IpNo") = hidipnumber.Value
-            For Each column In DietColumns.Skip(1)
-                row(column) = posted(column)
+        SyncLock StoreLock
+            Dim store = ReadStore()
+            Dim bookings = store.Tables("DietBooking")
+            Dim serial = bookings.Rows.Cast(Of DataRow)().Select(Function(row) CInt(Val(Convert.ToString(row("DbSerialNo"))))).DefaultIfEmpty().Max()
+            For Each row In PatientRows(store, "DietBooking", hidipnumber.Value)
+                row.Delete()
             Next
-            If posted("DbSerialNo") = "NIL" Then
-                serial += 1
-                row("DbSerialNo") = serial.ToString()
-            End If
-            bookings.Rows.Add(row)
-        Next
-        store.AcceptChanges()
-        store.WriteXml(StorePath(), XmlWriteMode.WriteSchema)
-        LoadDiets(store, hidipnumber.Value)
+            For Each posted As DataRow In PostedDiets().Rows
+                Dim row = bookings.NewRow()
+                row("IpNo") = hidipnumber.Value
+                For Each column In DietColumns.Skip(1)
+                    row(column) = posted(column)
+                Next
+                If posted("DbSerialNo") = "NIL" Then
+                    serial += 1
+                    row("DbSerialNo") = serial.ToString()
+                End If
+                bookings.Rows.Add(row)
+            Next
+            store.AcceptChanges()
+            store.WriteXml(StorePath(), XmlWriteMode.WriteSchema)
+            LoadDiets(store, hidipnumber.Value)
+        End SyncLock
     End Sub
 
 End Class
