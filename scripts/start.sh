@@ -26,6 +26,10 @@ http {
   server {
     listen 127.0.0.1:$port;
     root $site;
+    # App_Data (the store) and bin are not served, as under IIS.
+    location ~ ^/(App_Data|bin)/ {
+      return 404;
+    }
     location / {
       include /etc/nginx/fastcgi_params;
       fastcgi_param PATH_INFO "";

@@ -142,4 +142,11 @@ Public Class DietBookingJobsTests
         Assert.All(ipNos, Sub(ipNo) Assert.Empty(Search(ipNo).Values("hdndietLItemId")))
     End Sub
 
+    <Fact>
+    Public Sub StoreIsNotServed()
+        Dim refused = Assert.Throws(Of WebException)(Function() New WebClient().DownloadString(Environment.GetEnvironmentVariable("SITE_URL") & "/App_Data/DietBooking.xml"))
+
+        Assert.Equal(HttpStatusCode.NotFound, CType(refused.Response, HttpWebResponse).StatusCode)
+    End Sub
+
 End Class
