@@ -70,7 +70,6 @@ Partial Public Class Dietary_DietBookingNew
     Protected WithEvents DietBooking As HtmlForm
     Protected WithEvents divDietGroup As HtmlGenericControl
     Protected WithEvents RptDietGroup As Repeater
-    Protected WithEvents __parser As HtmlTableCell
     Protected WithEvents RptrDietEntryTable As Repeater
     Protected WithEvents div_DietEntryList As HtmlGenericControl
     Protected WithEvents RptrExtraItemTable As Repeater
