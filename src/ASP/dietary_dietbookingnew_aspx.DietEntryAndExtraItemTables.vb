@@ -1,7 +1,3 @@
-Imports System.Web.UI
-Imports System.Web.UI.HtmlControls
-Imports System.Web.UI.WebControls
-
 Namespace ASP
 Partial Public Class dietary_dietbookingnew_aspx
     Inherits Global.Dietary_DietBookingNew

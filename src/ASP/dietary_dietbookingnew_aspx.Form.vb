@@ -1,10 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports System.Web.UI
-Imports System.Web.UI.HtmlControls
-Imports System.Web.UI.WebControls
-
 Namespace ASP
     Partial Public Class dietary_dietbookingnew_aspx
         Inherits Global.Dietary_DietBookingNew
