@@ -64,97 +64,81 @@ Partial Public Class dietary_dietbookingnew_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control90() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFootItemSlno"
         ctl.Value = ""
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control91() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFooterSerialNo"
         ctl.Value = "NIL"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control92() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFooterItemCancel"
         ctl.Value = "I"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control93() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFooterDietOrder"
         ctl.Value = ""
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control94() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFooterAddToday"
         ctl.Value = "N"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control95() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFooterBilled"
         ctl.Value = "N"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control96() As HtmlSelect
-        Dim result As HtmlSelect
         Dim ctl As New HtmlSelect()
         ctl.TemplateControl = Me
         ctl.ID = "OptDiet_PersonType"
         CType(ctl, IAttributeAccessor).SetAttribute("class", "input_allocate bedshift_popup_txt2 Mandatory jumpFocusToNext clsNPOStatus")
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control97() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hdnFooterPersonType"
         AddHandler ctl.DataBinding, AddressOf __DataBinding__control97
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     Public Sub __DataBinding__control97(sender As Object, e As EventArgs)
@@ -166,12 +150,10 @@ Partial Public Class dietary_dietbookingnew_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control100() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "0"
         item.Text = "--Select supply time--"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
@@ -182,7 +164,6 @@ Partial Public Class dietary_dietbookingnew_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control98() As DropDownList
-        Dim result As DropDownList
         Dim ctl As New DropDownList()
         ctl.TemplateControl = Me
         ctl.ApplyStyleSheetSkin(Me)
@@ -190,13 +171,11 @@ Partial Public Class dietary_dietbookingnew_aspx
         CType(ctl, IAttributeAccessor).SetAttribute("class", "chooseCombo")
         CType(ctl, IAttributeAccessor).SetAttribute("Style", "width: 90%; display: none;")
         __BuildControl__control99(ctl.Items)
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control101() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctl As New HtmlInputText()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
@@ -204,24 +183,20 @@ Partial Public Class dietary_dietbookingnew_aspx
         CType(ctl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         CType(ctl, IAttributeAccessor).SetAttribute("class", "Mandatory clsDictList jumpFocusToNext clsNPOStatus")
         CType(ctl, IAttributeAccessor).SetAttribute("style", "width: 91%;")
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control102() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidFooterSupplyCode"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control103() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctl As New HtmlInputText()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
@@ -229,25 +204,21 @@ Partial Public Class dietary_dietbookingnew_aspx
         CType(ctl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         CType(ctl, IAttributeAccessor).SetAttribute("class", "Mandatory clsDictList jumpFocusToNext clsNPOStatus")
         CType(ctl, IAttributeAccessor).SetAttribute("style", "width: 92%;")
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control104() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hdnFooterDietCode"
         ctl.Value = ""
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control105() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctl As New HtmlInputText()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "text")
@@ -255,13 +226,11 @@ Partial Public Class dietary_dietbookingnew_aspx
         ctl.MaxLength = 2
         CType(ctl, IAttributeAccessor).SetAttribute("class", "DataEntryBox jumpFocusToNext clsNPOStatus NumberBox")
         CType(ctl, IAttributeAccessor).SetAttribute("style", "width: 100%; text-align: center; box-sizing: border-box")
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control107() As ImageButton
-        Dim result As ImageButton
         Dim ctl As New ImageButton()
         ctl.ApplyStyleSheetSkin(Me)
         ctl.ImageUrl = "../Img/today.png"
@@ -269,13 +238,11 @@ Partial Public Class dietary_dietbookingnew_aspx
         ctl.CssClass = "NewButton clsNPOStatus clsaddButton"
         ctl.ID = "btnAddDiet"
         ctl.ToolTip = "Required Today"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control106() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         cell.TemplateControl = Me
         CType(cell, IAttributeAccessor).SetAttribute("class", "")
@@ -287,13 +254,11 @@ Partial Public Class dietary_dietbookingnew_aspx
         addButton = __BuildControl__control107()
         parser.AddParsedSubObject(addButton)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control108() As ImageButton
-        Dim result As ImageButton
         Dim ctl As New ImageButton()
         ctl.TemplateControl = Me
         ctl.ApplyStyleSheetSkin(Me)
@@ -303,13 +268,11 @@ Partial Public Class dietary_dietbookingnew_aspx
         ctl.CssClass = "NewButton clsNPOStatus clsaddButton"
         ctl.ID = "DietListingImagebtnAdd"
         ctl.ToolTip = "Add Item"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control109() As ImageButton
-        Dim result As ImageButton
         Dim ctl As New ImageButton()
         ctl.TemplateControl = Me
         ctl.ApplyStyleSheetSkin(Me)
@@ -319,8 +282,7 @@ Partial Public Class dietary_dietbookingnew_aspx
         ctl.CssClass = "NewButton clsNPOStatus clsaddButton"
         ctl.ID = "DietListingImagebtnClear"
         ctl.ToolTip = "Clear"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
@@ -394,20 +356,17 @@ Partial Public Class dietary_dietbookingnew_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRptrDietEntryTable() As Repeater
-        Dim result As Repeater
         Dim ctl As New Repeater()
         RptrDietEntryTable = ctl
         ctl.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control67))
         ctl.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control69))
         ctl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control89))
         ctl.ID = "RptrDietEntryTable"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldiv_DietEntryList() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctl As New HtmlGenericControl("div")
         div_DietEntryList = ctl
         ctl.TemplateControl = Me
@@ -419,13 +378,11 @@ Partial Public Class dietary_dietbookingnew_aspx
         entryRepeater = __BuildControlRptrDietEntryTable()
         parser.AddParsedSubObject(entryRepeater)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control111() As HtmlImage
-        Dim result As HtmlImage
         Dim ctl As New HtmlImage()
         ctl.TemplateControl = Me
         ctl.ID = "imgAdditem"
@@ -435,8 +392,7 @@ Partial Public Class dietary_dietbookingnew_aspx
         CType(ctl, IAttributeAccessor).SetAttribute("class", "NewButton clsaddButton")
         CType(ctl, IAttributeAccessor).SetAttribute("style", "padding: 0px; cursor: pointer; width: 24px; height: 24px;")
         CType(ctl, IAttributeAccessor).SetAttribute("onclick", "PopupAddDiet('Extra');")
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
@@ -475,20 +431,17 @@ Partial Public Class dietary_dietbookingnew_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRptrExtraItemTable() As Repeater
-        Dim result As Repeater
         Dim ctl As New Repeater()
         RptrExtraItemTable = ctl
         ctl.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control110))
         ctl.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control112))
         ctl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control116))
         ctl.ID = "RptrExtraItemTable"
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldiv_extraItemTable() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctl As New HtmlGenericControl("div")
         div_extraItemTable = ctl
         ctl.TemplateControl = Me
@@ -499,68 +452,58 @@ Partial Public Class dietary_dietbookingnew_aspx
         extraRepeater = __BuildControlRptrExtraItemTable()
         parser.AddParsedSubObject(extraRepeater)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control113() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidExtraItemSlno"
         AddHandler ctl.DataBinding, AddressOf __DataBinding__control113
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     Public Sub __DataBinding__control113(sender As Object, e As EventArgs)
         Dim container As RepeaterItem
         Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
         container = CType(target.BindingContainer, RepeaterItem)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Convert.ToString(dataItem("ItemSlno"), Globalization.CultureInfo.CurrentCulture)
+        target.Value = Convert.ToString(container.DataItem("ItemSlno"), Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control114() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidExtraDbSerialNo"
         AddHandler ctl.DataBinding, AddressOf __DataBinding__control114
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     Public Sub __DataBinding__control114(sender As Object, e As EventArgs)
         Dim container As RepeaterItem
         Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
         container = CType(target.BindingContainer, RepeaterItem)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Convert.ToString(dataItem("DbSerialNo"), Globalization.CultureInfo.CurrentCulture)
+        target.Value = Convert.ToString(container.DataItem("DbSerialNo"), Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control115() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctl As New HtmlInputHidden()
         ctl.TemplateControl = Me
         CType(ctl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctl.ID = "hidExtraPersonType"
         AddHandler ctl.DataBinding, AddressOf __DataBinding__control115
-        result = ctl
-        Return result
+        Return ctl
     End Function
 
     Public Sub __DataBinding__control115(sender As Object, e As EventArgs)
         Dim container As RepeaterItem
         Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
         container = CType(target.BindingContainer, RepeaterItem)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Convert.ToString(dataItem("PersonType"), Globalization.CultureInfo.CurrentCulture)
+        target.Value = Convert.ToString(container.DataItem("PersonType"), Globalization.CultureInfo.CurrentCulture)
     End Sub
 
 End Class
