@@ -1,6 +1,5 @@
 Namespace ASP
 Partial Public Class dietary_dietbookingnew_aspx
-    Inherits Global.Dietary_DietBookingNew
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control69(__ctrl As Control)

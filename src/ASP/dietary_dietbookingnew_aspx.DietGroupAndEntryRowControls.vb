@@ -1,6 +1,5 @@
 Namespace ASP
 Partial Class dietary_dietbookingnew_aspx
-    Inherits Dietary_DietBookingNew
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControldivDietGroup() As System.Web.UI.HtmlControls.HtmlGenericControl

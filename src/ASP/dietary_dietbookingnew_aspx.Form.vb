@@ -3,7 +3,6 @@ Option Explicit On
 
 Namespace ASP
     Partial Public Class dietary_dietbookingnew_aspx
-        Inherits Global.Dietary_DietBookingNew
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidipnumber() As HtmlInputHidden
