@@ -1,4 +1,4 @@
-Public Class DietBookingJobsTests
+Public Class DietBookingTests
 
     ' Writes the served copy's store with the patients that these tests use.
     Shared Sub New()
