@@ -484,7 +484,7 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControl__control3(ByVal __ctrl As Control)
-            ' divLoadMessage's progress template: the first commit holds none of its content.
+            ' divLoadMessage's progress template, which is empty.
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
